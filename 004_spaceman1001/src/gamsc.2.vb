@@ -1,0 +1,4 @@
+Partial Public Class gamsc
+    Inherits System.Windows.Forms.Form
+
+End Class

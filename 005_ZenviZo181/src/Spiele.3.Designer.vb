@@ -1,0 +1,4 @@
+Partial Class Spiele
+    Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' All controls and layout come from the designer partial class.
+''' </summary>
+Public Class forum
+
+End Class
