@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds no logic; shows only the designer's title and divider.
+''' </summary>
+Public Class EMAIL
+
+End Class
