@@ -341,7 +341,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Spends 50 gold to set health back to the full 240.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Nothing changes unless the player has at least 50 gold, so this purchase can never push
         ' gold below zero.
         If gold >= 50 Then
@@ -360,7 +360,7 @@ Partial Public Class Map1
     ''' Trades 10 health for points. The payout depends on the mode in Resetter.MIXES: 100 in modes
     ''' 1 and 6, 10 in mode 2, 3 in mode 3. Any other mode does nothing.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Requiring more than 10 keeps health at 1 or above after the trade, so 11 drops to 1 and
         ' 10 is refused. Only one of these blocks can match, because MIXES holds a single value.
         If leben > 10 And Resetter.MIXES = 1 Then
@@ -400,7 +400,7 @@ Partial Public Class Map1
     ''' button. The first price and bonus are whatever angriffak1 and angriffa1 held before the
     ''' first click. Modes other than 1, 2, 3 and 6 buy nothing.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ' Modes 1 and 6 use the same table. After buying level 1, 2, 3 and 4 the next price
         ' becomes 70, 80, 90 and 90. Buying level 5 disables the button as MAX and leaves
         ' angrifflvl at 6.

@@ -161,6 +161,22 @@ Partial Public Class Map1
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Loads the level that Resetter.MIXES names and places its monsters.
+    ''' </summary>
+    Private Sub Map1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Resetter.MIXES = 1 Then
+            mixen1()
+        ElseIf Resetter.MIXES = 2 Then
+            mixen2()
+        ElseIf Resetter.MIXES = 3 Then
+            mixen3()
+        ElseIf Resetter.MIXES = 6 Then
+            mixen6()
+        End If
+        mixerstellung()
+    End Sub
+
     Dim la1 As Integer
     ''' <summary>
     ''' As Integer applies to every name in the list, so all eighteen counters are Integer and start
