@@ -138,7 +138,7 @@ Partial Public Class Map1
     ''' One click on the mon12 button: the player hits, mon12 may strike back, and a kill pays out
     ''' and starts Timer13. Every other ButtonNN_Click repeats this with its own fields.
     ''' </summary>
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
 
         ' The click count lives only in the label text, read as a number before adding 1, so the
         ' text must always be numeric or this line throws.
@@ -182,7 +182,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Moves Label51 up 1 px per tick and stops after 14 ticks, 14 px in total.
     ''' </summary>
-    Private Sub Timer13_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer13_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer13.Tick
         mon12t = mon12t + 1
         Label51.Location = New Point(Label51.Location.X, Label51.Location.Y - 1)
         ' mon12t is not reset here, so the animation runs once; the equality test needs it to
@@ -200,7 +200,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon13, with Label54 for its life, Label53 as reward and Timer14.
     ''' </summary>
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon13l = mon13l - ang
@@ -227,7 +227,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label53, counted by mon13t.
     ''' </summary>
-    Private Sub Timer14_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer14_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer14.Tick
         mon13t = mon13t + 1
         Label53.Location = New Point(Label53.Location.X, Label53.Location.Y - 1)
         If mon13t = 14 Then
@@ -241,7 +241,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon14, with Label15 for its life, Label16 as reward and Timer15.
     ''' </summary>
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon14l = mon14l - ang
@@ -268,7 +268,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label16, counted by mon14t.
     ''' </summary>
-    Private Sub Timer15_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer15_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer15.Tick
         mon14t = mon14t + 1
         Label16.Location = New Point(Label16.Location.X, Label16.Location.Y - 1)
         If mon14t = 14 Then
@@ -282,7 +282,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon15, with Label22 for its life, Label21 as reward and Timer16.
     ''' </summary>
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon15l = mon15l - ang
@@ -310,7 +310,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label21, counted by mon15t.
     ''' </summary>
-    Private Sub Timer16_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer16_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer16.Tick
         mon15t = mon15t + 1
         Label21.Location = New Point(Label21.Location.X, Label21.Location.Y - 1)
         If mon15t = 14 Then
@@ -324,7 +324,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon16, with Label34 for its life, Label33 as reward and Timer17.
     ''' </summary>
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon16l = mon16l - ang
@@ -351,7 +351,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label33, counted by mon16t.
     ''' </summary>
-    Private Sub Timer17_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer17_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer17.Tick
         mon16t = mon16t + 1
         Label33.Location = New Point(Label33.Location.X, Label33.Location.Y - 1)
         If mon16t = 14 Then
@@ -366,7 +366,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon17, with Label32 for its life, Label31 as reward and Timer18.
     ''' </summary>
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon17l = mon17l - ang
@@ -393,7 +393,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label31, counted by mon17t.
     ''' </summary>
-    Private Sub Timer18_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer18_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer18.Tick
         mon17t = mon17t + 1
         Label31.Location = New Point(Label31.Location.X, Label31.Location.Y - 1)
         If mon17t = 14 Then
@@ -408,7 +408,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon18, with Label44 for its life, Label43 as reward and Timer19.
     ''' </summary>
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon18l = mon18l - ang
@@ -435,7 +435,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label43, counted by mon18t.
     ''' </summary>
-    Private Sub Timer19_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer19_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer19.Tick
         mon18t = mon18t + 1
         Label43.Location = New Point(Label43.Location.X, Label43.Location.Y - 1)
         If mon18t = 14 Then
@@ -449,7 +449,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon19, with Label56 for its life, Label55 as reward and Timer20.
     ''' </summary>
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon19l = mon19l - ang
@@ -476,7 +476,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label55, counted by mon19t.
     ''' </summary>
-    Private Sub Timer20_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer20_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer20.Tick
         mon19t = mon19t + 1
         Label55.Location = New Point(Label55.Location.X, Label55.Location.Y - 1)
         If mon19t = 14 Then
@@ -490,7 +490,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon20, with Label58 for its life, Label57 as reward and Timer21.
     ''' </summary>
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon20l = mon20l - ang
@@ -517,7 +517,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label57, counted by mon20t.
     ''' </summary>
-    Private Sub Timer21_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer21_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer21.Tick
         mon20t = mon20t + 1
         Label57.Location = New Point(Label57.Location.X, Label57.Location.Y - 1)
         If mon20t = 14 Then
@@ -531,7 +531,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon21, with Label60 for its life, Label59 as reward and Timer22.
     ''' </summary>
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon21l = mon21l - ang
@@ -558,7 +558,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label59, counted by mon21t.
     ''' </summary>
-    Private Sub Timer22_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer22_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer22.Tick
         mon21t = mon21t + 1
         Label59.Location = New Point(Label59.Location.X, Label59.Location.Y - 1)
         If mon21t = 14 Then
@@ -572,7 +572,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon22, with Label62 for its life, Label61 as reward and Timer23.
     ''' </summary>
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon22l = mon22l - ang
@@ -599,7 +599,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label61, counted by mon22t.
     ''' </summary>
-    Private Sub Timer23_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer23_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer23.Tick
         mon22t = mon22t + 1
         Label61.Location = New Point(Label61.Location.X, Label61.Location.Y - 1)
         If mon22t = 14 Then
@@ -613,7 +613,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Button30_Click for mon23, with Label64 for its life, Label63 as reward and Timer24.
     ''' </summary>
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
 
         angriffelabel.Text = angriffelabel.Text + 1
         mon23l = mon23l - ang
@@ -640,7 +640,7 @@ Partial Public Class Map1
     ''' <summary>
     ''' Same as Timer13_Tick for Label63, counted by mon23t.
     ''' </summary>
-    Private Sub Timer24_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer24_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer24.Tick
         mon23t = mon23t + 1
         Label63.Location = New Point(Label63.Location.X, Label63.Location.Y - 1)
         If mon23t = 14 Then
@@ -648,6 +648,99 @@ Partial Public Class Map1
             Label63.Visible = False
             wc = wc + 1
             win()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The start values of a round, all in one place. Each monster's life and attack are the ones
+    ''' its click handler writes into its label, and leben 60 is the "/60" and the 240 px bar. ang 6
+    ''' and rüs 10 are plain choices: only mon14, mon16 and mon18 hit harder than the armour, and
+    ''' clearing the map costs 52 of the 60 life points. Each kill pays 10 gold and 100 score.
+    ''' </summary>
+    Private Sub Map1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        leben = 60
+        ang = 6
+        rüs = 10
+        mon12l = 16
+        mon12a = 8
+        mon12g = 10
+        mon12s = 100
+        mon13l = 14
+        mon13a = 6
+        mon13g = 10
+        mon13s = 100
+        mon14l = 11
+        mon14a = 11
+        mon14g = 10
+        mon14s = 100
+        mon15l = 12
+        mon15a = 9
+        mon15g = 10
+        mon15s = 100
+        mon16l = 12
+        mon16a = 11
+        mon16g = 10
+        mon16s = 100
+        mon17l = 12
+        mon17a = 10
+        mon17g = 10
+        mon17s = 100
+        mon18l = 46
+        mon18a = 16
+        mon18g = 10
+        mon18s = 100
+        mon19l = 10
+        mon19a = 9
+        mon19g = 10
+        mon19s = 100
+        mon20l = 9
+        mon20a = 9
+        mon20g = 10
+        mon20s = 100
+        mon21l = 12
+        mon21a = 8
+        mon21g = 10
+        mon21s = 100
+        mon22l = 9
+        mon22a = 10
+        mon22g = 10
+        mon22s = 100
+        mon23l = 11
+        mon23a = 7
+        mon23g = 10
+        mon23s = 100
+    End Sub
+
+    ''' <summary>
+    ''' Called after each reward animation: once all twelve monsters are beaten (wc 12) and leben
+    ''' is still above 0, the round is won and the score label shows the result. As in gamsc.ende()
+    ''' of 004, a win needs life left, so a lost round never shows as won.
+    ''' </summary>
+    Sub win()
+        If wc = 12 And leben > 0 Then
+            Label5.Text = "GEWONNEN - SCORE " & score
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Called after each click: once leben reaches 0 the round is lost, the life label shows GAME
+    ''' OVER and the monster buttons take no more clicks, as gamsc.ende() ends the round in 004.
+    ''' </summary>
+    Sub loose()
+        If leben <= 0 Then
+            Label12.Text = "GAME OVER"
+            Button30.Enabled = False
+            Button31.Enabled = False
+            Button14.Enabled = False
+            Button15.Enabled = False
+            Button21.Enabled = False
+            Button20.Enabled = False
+            Button26.Enabled = False
+            Button32.Enabled = False
+            Button33.Enabled = False
+            Button34.Enabled = False
+            Button35.Enabled = False
+            Button36.Enabled = False
         End If
     End Sub
 
