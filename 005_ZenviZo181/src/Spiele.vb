@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class Spiele
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub Spiele_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Spiele_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
