@@ -46,36 +46,18 @@ Public Class GameTests
         g.Button3.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub
+
     ' The games that are parts of this project start from their buttons for their tickets (CZC 0.1.5 world).
     <Fact>
     Public Sub SpieleStartsTheJoinedGamesForTheirTickets()
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory.Replace("tests", "src")
         f.ButtonSpiele.PerformClick() : f.spi.Button10.PerformClick()
         For Each game In {(f.spi.Buttonallgames015, f.spi.Buttonpvpd2gsm100015, "PVPMAPPYS2DSM1.exe", 5),
                           (f.spi.Buttonallgames015, f.spi.Buttonpvpd2pg015, "PVPMAPPYS2DPG.exe", 3),
                           (f.spi.Buttonspiela015, f.spi.Buttonsazxcom015, "OPERATIONMULTI.exe", 2)}
             game.Item1.PerformClick()
             f.czc015 = game.Item4 + 1
-            Dim before = Games(game.Item3)
-            game.Item2.PerformClick()
-            Threading.Thread.Sleep(3000)
-            Dim started = Games(game.Item3).Except(before).Select(Function(id) Process.GetProcessById(id)).ToList()
-            Dim running = started.Where(Function(p) Not p.HasExited).Count()
-            started.ForEach(Sub(p) p.Kill())
+            Dim running = StartedAndRunning(game.Item3, AddressOf game.Item2.PerformClick)
             Assert.Equal((1, "1", 1), (f.czc015, f.shh.Labelcz015ticket.Text, running))
         Next
     End Sub
-
-    ' Ids of the running processes whose command line names the game.
-    Private Shared Function Games(exe As String) As Integer()
-        Return Process.GetProcesses().Where(Function(p) CommandLine(p.Id).Contains(exe)).Select(Function(p) p.Id).ToArray()
-    End Function
-
-    Private Shared Function CommandLine(id As Integer) As String
-        Try
-            Return IO.File.ReadAllText("/proc/" & id & "/cmdline")
-        Catch ex As IO.IOException
-            Return ""
-        End Try
-    End Function
 End Class

@@ -107,29 +107,10 @@ Public Class ClientTests
         f.ButtonSpiele.PerformClick()
         f.ppt = 1 : f.pms1 = True
         Pump(Function() s.Label4.Text = "1")
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory.Replace("tests", "src")
-        Dim before = Games()
-        s.Button1.PerformClick()
+        Dim running = StartedAndRunning("PVPMAPPYSSM.exe", AddressOf s.Button1.PerformClick)
         f.pms1 = False
-        Threading.Thread.Sleep(3000)
-        Dim started = Games().Except(before).Select(Function(id) Process.GetProcessById(id)).ToList()
-        Dim running = started.Where(Function(p) Not p.HasExited).Count()
-        started.ForEach(Sub(p) p.Kill())
         Assert.Equal(("0", 0, 1), (s.Label4.Text, f.ppt, running))
     End Sub
-
-    ' Ids of the running processes whose command line names the game.
-    Private Shared Function Games() As Integer()
-        Return Process.GetProcesses().Where(Function(p) CommandLine(p.Id).Contains("PVPMAPPYSSM.exe")).Select(Function(p) p.Id).ToArray()
-    End Function
-
-    Private Shared Function CommandLine(id As Integer) As String
-        Try
-            Return IO.File.ReadAllText("/proc/" & id & "/cmdline")
-        Catch ex As IO.IOException
-            Return ""
-        End Try
-    End Function
 
     Private Shared Sub Pump(done As Func(Of Boolean))
         Dim t = Now.AddSeconds(5)
