@@ -19,11 +19,11 @@ public class GameTests
     [Fact]
     public void OpenedTileGivesItsPrizeForOneGame()
     {
-        using (var f = Open(("ok1", 3)))
+        using (var f = Open(("ok5", 3)))
         {
-            f.Button1.PerformClick();
-            Assert.Equal("Free\r\nGames\r\n+4", f.Label8.Text);
-            Assert.False(f.Button1.Visible);
+            f.Button5.PerformClick();
+            Assert.Equal("Free\r\nGames\r\n+4", f.Label12.Text);
+            Assert.False(f.Button5.Visible);
             Assert.Equal("6", f.Label3.Text);
         }
     }

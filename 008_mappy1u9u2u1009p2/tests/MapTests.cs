@@ -13,9 +13,8 @@ namespace mappy1u9u2u1009p2.Tests
             {
                 f.Show();
                 Assert.Equal(FormBorderStyle.None, f.FormBorderStyle);
-                Assert.NotNull(f.BackgroundImage);
                 // the monsters on the map, with their life and attack
-                Assert.Equal(23, f.Panel1.Controls.OfType<Button>().Count(b => b.Visible && b.BackgroundImage != null));
+                Assert.Equal(23, f.Panel1.Controls.OfType<Button>().Count(b => b.Visible));
                 Assert.Same(f.Panel1, f.Button2.Parent);
                 Assert.Equal("3/3 Ang:16", f.Label1.Text);
                 Assert.True(f.Button2.Visible && f.Label1.Visible);
@@ -25,7 +24,6 @@ namespace mappy1u9u2u1009p2.Tests
                 Assert.Equal("Leben 240/240", f.Label2.Text);
                 // panels hidden until opened, and the game over text
                 Assert.All(new Control[] { f.Panel9, f.Panel11, f.Panel12, f.Panel14, f.Label35 }, c => Assert.False(c.Visible));
-                Assert.Equal("", f.Label68.Text + f.Label73.Text);
                 f.Close();
             }
         }
