@@ -3,4 +3,8 @@
 ''' </summary>
 Public Class Start
 
+    ' A UserControl's Load runs once, when the page is first shown: the welcome credit is paid at launch.
+    Private Sub Start_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        wilkommen100()
+    End Sub
 End Class

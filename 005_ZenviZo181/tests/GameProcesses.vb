@@ -1,11 +1,13 @@
 ''' <summary>
 ''' Starts a game by a click from the program's own output folder, as a user starts the program, and
-''' ends the game's processes by id. The earlier client's tests (006) use this file too.
+''' ends the game's processes that the click started, by id. The earlier client's tests (006) use this file too.
 ''' </summary>
 Public Module GameProcesses
     ''' <summary>How many processes of the game the click started that still run 3 s later.</summary>
     Public Function StartedAndRunning(exe As String, click As Action) As Integer
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory.Replace("tests", "src")
+        ' The tests run from <part>/tests/bin/<configuration>/<framework>, the program from <part>/src/bin/<configuration>/<framework>.
+        Dim tests = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Environment.CurrentDirectory = IO.Path.Combine(tests.Parent.Parent.Parent.Parent.FullName, "src", "bin", tests.Parent.Name, tests.Name)
         Dim before = Games(exe)
         click()
         Threading.Thread.Sleep(3000)
@@ -15,14 +17,15 @@ Public Module GameProcesses
         Return running
     End Function
 
-    ' Ids of the running processes whose command line names the game.
+    ' Ids of the test process's children whose command line names the game.
     Private Function Games(exe As String) As Integer()
-        Return Process.GetProcesses().Where(Function(p) CommandLine(p.Id).Contains(exe)).Select(Function(p) p.Id).ToArray()
+        Dim parent = vbLf & "PPid:" & vbTab & Process.GetCurrentProcess().Id & vbLf
+        Return Process.GetProcesses().Where(Function(p) ProcFile(p.Id, "status").Contains(parent) AndAlso ProcFile(p.Id, "cmdline").Contains(exe)).Select(Function(p) p.Id).ToArray()
     End Function
 
-    Private Function CommandLine(id As Integer) As String
+    Private Function ProcFile(id As Integer, name As String) As String
         Try
-            Return IO.File.ReadAllText("/proc/" & id & "/cmdline")
+            Return IO.File.ReadAllText("/proc/" & id & "/" & name)
         Catch ex As IO.IOException
             Return ""
         End Try

@@ -15,10 +15,15 @@ Public Class GameTests
         f.spi.Buttoninfo015.PerformClick() : Assert.True(f.spi.PanelInfo015.Visible)
         f.spi.Buttonczc015.PerformClick() : Assert.True(f.spi.Panelczc015.Visible)
         f.spi.Buttonallgames015.PerformClick() : Assert.True(f.spi.Panelallgames015.Visible) : Assert.False(f.spi.Panelczc015.Visible)
-        StartOpz(8)
+        ' CZ earned in play (welcome 100, WEB 80 + 10, NEWS 20) unlock CZC0152 (150) and buy 10 of its tickets (50).
+        f.ButtonWeb.PerformClick() : Click(f.we.PictureBoxWelretro)
+        f.we.Buttonweb4pwelretrogn.PerformClick() : f.we.Buttonweb4pwelretrogn2.PerformClick()
+        f.ButtonNews.PerformClick() : f.ne.Button1.PerformClick()
+        f.ButtonShop.PerformClick() : f.shh.Button15.PerformClick() : f.shh.Button14.PerformClick()
+        f.ButtonSpiele.PerformClick() : f.spi.ButtonCZC0152.PerformClick() : f.spi.Button31.PerformClick()
         Assert.True(f.spi.PanelCZC0152.Visible) : Assert.False(f.spi.PanelCozC015.Visible)
         Assert.True(f.PanelGAMER.Visible) : Assert.True(f.PanelGAMER.Controls.Contains(f.opzxcksss))
-        Assert.Equal(0, f.czc0152Ti) : Assert.Equal("0", f.opzxcksss.Label9.Text)
+        Assert.Equal({10, 2}, {f.cz, f.czc0152Ti}) : Assert.Equal("2", f.opzxcksss.Label9.Text)
     End Sub
 
     <Fact>

@@ -75,7 +75,7 @@ Public Class PageTests
         f.endl = 480 : f.ButtonShop.PerformClick() : f.shh.ButtonEND.PerformClick() : f.shh.Button1.PerformClick()
         f.ButtonBank.PerformClick()
         Assert.Same(f.ba, f.PanelMiddleScreen.Controls(0))
-        Assert.Equal({"20", "0", "2"}, {f.ba.Label8.Text, f.ba.Label13.Text, f.ba.Label3.Text})
+        Assert.Equal({"120", "0", "2"}, {f.ba.Label8.Text, f.ba.Label13.Text, f.ba.Label3.Text})
         f.ButtonCZCTE.PerformClick()
         Assert.Same(f.czct, f.PanelMiddleScreen.Controls(0))
         Assert.Equal({"0", "5"}, {f.czct.Label1.Text, f.czct.Label36.Text})

@@ -8,10 +8,12 @@ Public Class WebNewsTests
         f.ButtonWeb.PerformClick()
         Click(f.we.PictureBoxWelretro)
         Assert.True(f.we.Panelweb4pwelretro.Visible)
-        f.we.Buttonweb4pwelretrogn.PerformClick()
-        f.we.Buttonweb4pwelretrogn2.PerformClick()
-        Assert.Equal(90, f.cz)
-        Assert.Equal({"90", "90", "Du hast dein Geschenk eingesammelt!"}, {f.crediterlabel.Text, f.ba.Label8.Text, f.we.Label2.Text})
+        ' The welcome credit (100) is paid at launch; each gift pays once, however often it is clicked.
+        For i = 1 To 2
+            f.we.Buttonweb4pwelretrogn.PerformClick() : f.we.Buttonweb4pwelretrogn2.PerformClick()
+        Next
+        Assert.Equal(190, f.cz)
+        Assert.Equal({"190", "190", "Du hast dein Geschenk eingesammelt!"}, {f.crediterlabel.Text, f.ba.Label8.Text, f.we.Label2.Text})
         f.we.Button1.PerformClick()
         Assert.True(f.we.Panelweb4p1.Visible)
         Assert.False(f.we.Panelweb4pwelretro.Visible)
@@ -24,8 +26,8 @@ Public Class WebNewsTests
         Assert.True(f.ne.Panelnews2.Visible) : Assert.False(f.ne.Panelnews1.Visible)
         f.ne.Buttonnews1.PerformClick()
         Assert.True(f.ne.Panelnews1.Visible)
-        f.ne.Button1.PerformClick()
-        Assert.Equal(20, f.cz) : Assert.True(f.ne.Label6.Visible)
+        f.ne.Button1.PerformClick() : f.ne.Button1.PerformClick()
+        Assert.Equal(120, f.cz) : Assert.True(f.ne.Label6.Visible)
         f.patchstatus = 1
         f.ne.Buttonnews2.PerformClick()
         f.ne.ButtonNews3.PerformClick()
@@ -33,17 +35,6 @@ Public Class WebNewsTests
         f.ne.ButtonCIVSHOP.PerformClick()
         Assert.Same(f.shh, f.PanelMiddleScreen.Controls(0))
         Assert.True(f.shh.PanelCIV.Visible) : Assert.False(f.shh.PanelCZ.Visible)
-    End Sub
-
-    <Fact>
-    Public Sub OneTimeGiftsPayOnceWhenClickedTwice()
-        f.ButtonWeb.PerformClick() : Click(f.we.PictureBoxWelretro)
-        For i = 1 To 2
-            f.we.Buttonweb4pwelretrogn.PerformClick() : f.we.Buttonweb4pwelretrogn2.PerformClick()
-        Next
-        f.ButtonNews.PerformClick()
-        f.ne.Button1.PerformClick() : f.ne.Button1.PerformClick()
-        Assert.Equal(110, f.cz)
     End Sub
 
     <Fact>

@@ -16,6 +16,8 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            ' Under Mono, AutoSize labels with a border draw no text unless compatible text rendering is on.
+            Global.System.Windows.Forms.Application.SetCompatibleTextRenderingDefault(True)
             Me.MainForm = Global.ZenviZo._1._8._1.Form1
         End Sub
     End Class
