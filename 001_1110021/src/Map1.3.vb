@@ -136,7 +136,7 @@ Partial Public Class Map1
         montp6 = 8
         monftp6 = 8
         monang6 = 12
-        labtp6sx = 76
+        labtp6sx = 64
         labtp6lx = 727
         labtp6ly = 229
 
