@@ -9,11 +9,11 @@ Public Class Cydato
     Dim bu1 As Integer
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' The 35 CZ are taken before the game is started; the relative path resolves against the
-        ' current working directory.
+        ' The 35 CZ are taken once the game has been started; the path resolves against the
+        ' application's own folder.
         If Form1.Label3.Text >= 35 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\Exostar.exe"))
             Form1.Label3.Text = Form1.Label3.Text - 35
-            System.Diagnostics.Process.Start("Resources\Exostar.exe")
             End If
         Button6.Select()
     End Sub
@@ -21,8 +21,8 @@ Public Class Cydato
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Same flow as Button5_Click, at 20 CZ.
         If Form1.Label3.Text >= 20 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\LUCKYMACHINE.exe"))
             Form1.Label3.Text = Form1.Label3.Text - 20
-            System.Diagnostics.Process.Start("Resources\LUCKYMACHINE.exe")
             End If
         Button6.Select()
     End Sub
