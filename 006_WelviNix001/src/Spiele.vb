@@ -30,9 +30,9 @@ Public Class Spiele
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Label4.Text >= 1 Then
+            Call Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYSSM.exe"))
             Label4.Text = Label4.Text - 1
             Form1.ppt = Form1.ppt - 1
-            Call Process.Start("Resources\PVPMAPPYSSM.exe")
 
         End If
         ' ppms reloads Label4 from Form1.ppt, so the shown count follows the shared counter.
