@@ -54,21 +54,18 @@ Partial Public Class Spiele
     End Sub
 
     Private Sub Buttonpvpd2gsm100015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd2gsm100015.Click
-        ' Each game button follows this pattern with its own cost: check, deduct, update this
-        ' screen's label, launch, then update the label on Form1.shh. With 6 coins and a cost of
+        ' Each game button follows this pattern with its own cost: check, launch, deduct, then
+        ' update this screen's label and the label on Form1.shh. With 6 coins and a cost of
         ' 5, the balance becomes 1 and both labels show "1". With fewer coins than the cost,
         ' nothing changes and no game starts.
         If Form1.czc015 >= 5 Then
-            ' The deduction runs before the launch. If Process.Start throws, the coins are already
-            ' gone and Labelczc015 already shows the new value, but Form1.shh.Labelcz015ticket
-            ' keeps the old one.
+            ' The game is found in this program's own folder, whatever the current directory. If
+            ' Process.Start throws, no coins are taken.
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2DSM1.exe"))
             Form1.czc015 -= 5
             ' Option Strict Off lets the number be assigned to Text without an explicit
             ' conversion.
             Labelczc015.Text = Form1.czc015
-            ' The relative path resolves against the process's current directory, not necessarily
-            ' the folder of this program.
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2DSM1.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         ' Focus moves to Button40 whether or not the game was bought.
@@ -77,9 +74,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonpvpd2gsm101015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd2gsm101015.Click
         If Form1.czc015 >= 3 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2DSM2.exe"))
             Form1.czc015 -= 3
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2DSM2.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -87,9 +84,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonpvpd2gbm11015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd2gbm11015.Click
         If Form1.czc015 >= 4 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2DBM1.exe"))
             Form1.czc015 -= 4
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2DBM1.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -97,9 +94,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonpvpd2gbm12015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd2gbm12015.Click
         If Form1.czc015 >= 4 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2DBM2.exe"))
             Form1.czc015 -= 4
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2DBM2.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -107,9 +104,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonpvpd2gbm21015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd2gbm21015.Click
         If Form1.czc015 >= 4 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2DBM3.exe"))
             Form1.czc015 -= 4
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2DBM3.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -117,9 +114,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonpvpd23wexo015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd23wexo015.Click
         If Form1.czc015 >= 8 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2D3W.exe"))
             Form1.czc015 -= 8
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2D3W.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -127,9 +124,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonpvpd2pg015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpd2pg015.Click
         If Form1.czc015 >= 3 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYS2DPG.exe"))
             Form1.czc015 -= 3
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYS2DPG.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -137,9 +134,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonra015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonra015.Click
         If Form1.czc015 >= 7 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\RIPPIEALLSTARS.exe"))
             Form1.czc015 -= 7
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\RIPPIEALLSTARS.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -147,9 +144,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonopzmem015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonopzmem015.Click
         If Form1.czc015 >= 2 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\OPERATIONMEMORY.exe"))
             Form1.czc015 -= 2
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\OPERATIONMEMORY.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -158,9 +155,9 @@ Partial Public Class Spiele
     Private Sub Buttonpvpmfw1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonpvpmfw1.Click
         ' At the lowest cost, any balance of 1 or more is enough.
         If Form1.czc015 >= 1 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\PVPMAPPYSOLO2DFW1.exe"))
             Form1.czc015 -= 1
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\PVPMAPPYSOLO2DFW1.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -184,9 +181,9 @@ Partial Public Class Spiele
         ' This is the highest cost on this screen. A balance of 12 or less leaves the button
         ' without effect.
         If Form1.czc015 >= 13 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\EXOSTAR.exe"))
             Form1.czc015 -= 13
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\EXOSTAR.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -194,9 +191,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonsalm015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonsalm015.Click
         If Form1.czc015 >= 7 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\LUCKYMACHINE.exe"))
             Form1.czc015 -= 7
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\LUCKYMACHINE.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
@@ -204,9 +201,9 @@ Partial Public Class Spiele
 
     Private Sub Buttonsazxcom015_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonsazxcom015.Click
         If Form1.czc015 >= 2 Then
+            System.Diagnostics.Process.Start(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources\OPERATIONMULTI.exe"))
             Form1.czc015 -= 2
             Labelczc015.Text = Form1.czc015
-            System.Diagnostics.Process.Start("Resources\OPERATIONMULTI.exe")
             Form1.shh.Labelcz015ticket.Text = Form1.czc015
         End If
         Button40.Select()
