@@ -1,13 +1,12 @@
 ''' <summary>
-''' Starts a game by a click from the program's own output folder, as a user starts the program, and
-''' ends the game's processes that the click started, by id. The earlier client's tests (006) use this file too.
+''' Starts a game by a click while the current directory is another folder than the program's, as when a user
+''' starts the program from a shortcut, and ends the game's processes that the click started, by id. The earlier
+''' client's tests (006) use this file too.
 ''' </summary>
 Public Module GameProcesses
     ''' <summary>How many processes of the game the click started that still run 3 s later.</summary>
     Public Function StartedAndRunning(exe As String, click As Action) As Integer
-        ' The tests run from <part>/tests/bin/<configuration>/<framework>, the program from <part>/src/bin/<configuration>/<framework>.
-        Dim tests = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        Environment.CurrentDirectory = IO.Path.Combine(tests.Parent.Parent.Parent.Parent.FullName, "src", "bin", tests.Parent.Name, tests.Name)
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
         Dim before = Games(exe)
         click()
         Threading.Thread.Sleep(3000)

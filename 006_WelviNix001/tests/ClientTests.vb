@@ -84,6 +84,17 @@ Public Class ClientTests
         Assert.Equal("19", f.Label3.Text)
     End Sub
 
+    ' The slot machines start their games for 35 CZ (Exostar) and 20 CZ (LUCKYMACHINE).
+    <Fact>
+    Public Sub SlotMachinesStartTheirGamesForTheirCz()
+        Dim c = f.csp
+        c.Button1.PerformClick()
+        f.Label3.Text = "55"
+        Assert.Equal(1, StartedAndRunning("Exostar.exe", AddressOf c.Button5.PerformClick))
+        Assert.Equal(1, StartedAndRunning("LUCKYMACHINE.exe", AddressOf c.Button7.PerformClick))
+        Assert.Equal("0", f.Label3.Text)
+    End Sub
+
     ' Spiele's timer shows the PP tickets once pms1 is set; without a ticket the start is refused.
     <Fact>
     Public Sub SpieleShowsTheTicketsAndRefusesStartWithoutOne()
