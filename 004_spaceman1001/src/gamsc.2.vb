@@ -1,4 +1,0 @@
-Partial Public Class gamsc
-    Inherits System.Windows.Forms.Form
-
-End Class
