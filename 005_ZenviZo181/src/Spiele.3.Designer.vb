@@ -1,4 +1,0 @@
-Partial Class Spiele
-    Inherits System.Windows.Forms.UserControl
-
-End Class
