@@ -18,10 +18,10 @@ Partial Public Class Map1
         ' The & operator turns gold1 into text. For example, gold1 = 25 gives "Gold +25".
         gal1.Text = "Gold +" & gold1
         gal1.Location = New Point(gold1llx, gold1lly)
-        gal1.Size = New Size(gold1lsx, gal1.Width)
+        gal1.Size = New Size(gold1lsx, gal1.Height)
         ' Only the width of the stat label comes from labtp1sx.
         mal1.Location = New Point(labtp1lx, labtp1ly)
-        mal1.Size = New Size(labtp1sx, mal1.Width)
+        mal1.Size = New Size(labtp1sx, mal1.Height)
         ' The stat line shows current hit points over maximum hit points, then attack. For
         ' example, montp1 = 30, monftp1 = 50 and monang1 = 7 give "30/50 Ang: 7".
         mal1.Text = montp1 & "/" & monftp1 & " Ang: " & monang1
@@ -41,9 +41,9 @@ Partial Public Class Map1
         monknopf2.BackgroundImage = monster2
         gal2.Text = "Gold +" & gold2
         gal2.Location = New Point(gold2llx, gold2lly)
-        gal2.Size = New Size(gold2lsx, gal2.Width)
+        gal2.Size = New Size(gold2lsx, gal2.Height)
         mal2.Location = New Point(labtp2lx, labtp2ly)
-        mal2.Size = New Size(labtp2sx, mal2.Width)
+        mal2.Size = New Size(labtp2sx, mal2.Height)
         mal2.Text = montp2 & "/" & monftp2 & " Ang: " & monang2
         mal2.Visible = monwe2
         monknopf2.Visible = monkn2
@@ -53,9 +53,9 @@ Partial Public Class Map1
         monknopf3.BackgroundImage = monster3
         gal3.Text = "Gold +" & gold3
         gal3.Location = New Point(gold3llx, gold3lly)
-        gal3.Size = New Size(gold3lsx, gal3.Width)
+        gal3.Size = New Size(gold3lsx, gal3.Height)
         mal3.Location = New Point(labtp3lx, labtp3ly)
-        mal3.Size = New Size(labtp3sx, mal3.Width)
+        mal3.Size = New Size(labtp3sx, mal3.Height)
         mal3.Text = montp3 & "/" & monftp3 & " Ang: " & monang3
         mal3.Visible = monwe3
         monknopf3.Visible = monkn3
@@ -65,9 +65,9 @@ Partial Public Class Map1
         monknopf4.BackgroundImage = monster4
         gal4.Text = "Gold +" & gold4
         gal4.Location = New Point(gold4llx, gold4lly)
-        gal4.Size = New Size(gold4lsx, gal4.Width)
+        gal4.Size = New Size(gold4lsx, gal4.Height)
         mal4.Location = New Point(labtp4lx, labtp4ly)
-        mal4.Size = New Size(labtp4sx, mal4.Width)
+        mal4.Size = New Size(labtp4sx, mal4.Height)
         mal4.Text = montp4 & "/" & monftp4 & " Ang: " & monang4
         mal4.Visible = monwe4
         monknopf4.Visible = monkn4
@@ -77,9 +77,9 @@ Partial Public Class Map1
         monknopf5.BackgroundImage = monster5
         gal5.Text = "Gold +" & gold5
         gal5.Location = New Point(gold5llx, gold5lly)
-        gal5.Size = New Size(gold5lsx, gal5.Width)
+        gal5.Size = New Size(gold5lsx, gal5.Height)
         mal5.Location = New Point(labtp5lx, labtp5ly)
-        mal5.Size = New Size(labtp5sx, mal5.Width)
+        mal5.Size = New Size(labtp5sx, mal5.Height)
         mal5.Text = montp5 & "/" & monftp5 & " Ang: " & monang5
         mal5.Visible = monwe5
         monknopf5.Visible = monkn5
@@ -89,9 +89,9 @@ Partial Public Class Map1
         monknopf6.BackgroundImage = monster6
         gal6.Text = "Gold +" & gold6
         gal6.Location = New Point(gold6llx, gold6lly)
-        gal6.Size = New Size(gold6lsx, gal6.Width)
+        gal6.Size = New Size(gold6lsx, gal6.Height)
         mal6.Location = New Point(labtp6lx, labtp6ly)
-        mal6.Size = New Size(labtp6sx, mal6.Width)
+        mal6.Size = New Size(labtp6sx, mal6.Height)
         mal6.Text = montp6 & "/" & monftp6 & " Ang: " & monang6
         mal6.Visible = monwe6
         monknopf6.Visible = monkn6
@@ -101,9 +101,9 @@ Partial Public Class Map1
         monknopf7.BackgroundImage = monster7
         gal7.Text = "Gold +" & gold7
         gal7.Location = New Point(gold7llx, gold7lly)
-        gal7.Size = New Size(gold7lsx, gal7.Width)
+        gal7.Size = New Size(gold7lsx, gal7.Height)
         mal7.Location = New Point(labtp7lx, labtp7ly)
-        mal7.Size = New Size(labtp7sx, mal7.Width)
+        mal7.Size = New Size(labtp7sx, mal7.Height)
         mal7.Text = montp7 & "/" & monftp7 & " Ang: " & monang7
         mal7.Visible = monwe7
         monknopf7.Visible = monkn7
@@ -113,9 +113,9 @@ Partial Public Class Map1
         monknopf8.BackgroundImage = monster8
         gal8.Text = "Gold +" & gold8
         gal8.Location = New Point(gold8llx, gold8lly)
-        gal8.Size = New Size(gold8lsx, gal8.Width)
+        gal8.Size = New Size(gold8lsx, gal8.Height)
         mal8.Location = New Point(labtp8lx, labtp8ly)
-        mal8.Size = New Size(labtp8sx, mal8.Width)
+        mal8.Size = New Size(labtp8sx, mal8.Height)
         mal8.Text = montp8 & "/" & monftp8 & " Ang: " & monang8
         mal8.Visible = monwe8
         monknopf8.Visible = monkn8
@@ -125,9 +125,9 @@ Partial Public Class Map1
         monknopf9.BackgroundImage = monster9
         gal9.Text = "Gold +" & gold9
         gal9.Location = New Point(gold9llx, gold9lly)
-        gal9.Size = New Size(gold9lsx, gal9.Width)
+        gal9.Size = New Size(gold9lsx, gal9.Height)
         mal9.Location = New Point(labtp9lx, labtp9ly)
-        mal9.Size = New Size(labtp9sx, mal9.Width)
+        mal9.Size = New Size(labtp9sx, mal9.Height)
         mal9.Text = montp9 & "/" & monftp9 & " Ang: " & monang9
         mal9.Visible = monwe9
         monknopf9.Visible = monkn9
@@ -137,9 +137,9 @@ Partial Public Class Map1
         monknopf10.BackgroundImage = monster10
         gal10.Text = "Gold +" & gold10
         gal10.Location = New Point(gold10llx, gold10lly)
-        gal10.Size = New Size(gold10lsx, gal10.Width)
+        gal10.Size = New Size(gold10lsx, gal10.Height)
         mal10.Location = New Point(labtp10lx, labtp10ly)
-        mal10.Size = New Size(labtp10sx, mal10.Width)
+        mal10.Size = New Size(labtp10sx, mal10.Height)
         mal10.Text = montp10 & "/" & monftp10 & " Ang: " & monang10
         mal10.Visible = monwe10
         monknopf10.Visible = monkn10
@@ -149,9 +149,9 @@ Partial Public Class Map1
         monknopf11.BackgroundImage = monster11
         gal11.Text = "Gold +" & gold11
         gal11.Location = New Point(gold11llx, gold11lly)
-        gal11.Size = New Size(gold11lsx, gal11.Width)
+        gal11.Size = New Size(gold11lsx, gal11.Height)
         mal11.Location = New Point(labtp11lx, labtp11ly)
-        mal11.Size = New Size(labtp11sx, mal11.Width)
+        mal11.Size = New Size(labtp11sx, mal11.Height)
         mal11.Text = montp11 & "/" & monftp11 & " Ang: " & monang11
         mal11.Visible = monwe11
         monknopf11.Visible = monkn11
@@ -161,9 +161,9 @@ Partial Public Class Map1
         monknopf12.BackgroundImage = monster12
         gal12.Text = "Gold +" & gold12
         gal12.Location = New Point(gold12llx, gold12lly)
-        gal12.Size = New Size(gold12lsx, gal12.Width)
+        gal12.Size = New Size(gold12lsx, gal12.Height)
         mal12.Location = New Point(labtp12lx, labtp12ly)
-        mal12.Size = New Size(labtp12sx, mal12.Width)
+        mal12.Size = New Size(labtp12sx, mal12.Height)
         mal12.Text = montp12 & "/" & monftp12 & " Ang: " & monang12
         mal12.Visible = monwe12
         monknopf12.Visible = monkn12
@@ -173,9 +173,9 @@ Partial Public Class Map1
         monknopf13.BackgroundImage = monster13
         gal13.Text = "Gold +" & gold13
         gal13.Location = New Point(gold13llx, gold13lly)
-        gal13.Size = New Size(gold13lsx, gal13.Width)
+        gal13.Size = New Size(gold13lsx, gal13.Height)
         mal13.Location = New Point(labtp13lx, labtp13ly)
-        mal13.Size = New Size(labtp13sx, mal13.Width)
+        mal13.Size = New Size(labtp13sx, mal13.Height)
         mal13.Text = montp13 & "/" & monftp13 & " Ang: " & monang13
         mal13.Visible = monwe13
         monknopf13.Visible = monkn13
@@ -185,9 +185,9 @@ Partial Public Class Map1
         monknopf14.BackgroundImage = monster14
         gal14.Text = "Gold +" & gold14
         gal14.Location = New Point(gold14llx, gold14lly)
-        gal14.Size = New Size(gold14lsx, gal14.Width)
+        gal14.Size = New Size(gold14lsx, gal14.Height)
         mal14.Location = New Point(labtp14lx, labtp14ly)
-        mal14.Size = New Size(labtp14sx, mal14.Width)
+        mal14.Size = New Size(labtp14sx, mal14.Height)
         mal14.Text = montp14 & "/" & monftp14 & " Ang: " & monang14
         mal14.Visible = monwe14
         monknopf14.Visible = monkn14
@@ -197,9 +197,9 @@ Partial Public Class Map1
         monknopf15.BackgroundImage = monster15
         gal15.Text = "Gold +" & gold15
         gal15.Location = New Point(gold15llx, gold15lly)
-        gal15.Size = New Size(gold15lsx, gal15.Width)
+        gal15.Size = New Size(gold15lsx, gal15.Height)
         mal15.Location = New Point(labtp15lx, labtp15ly)
-        mal15.Size = New Size(labtp15sx, mal15.Width)
+        mal15.Size = New Size(labtp15sx, mal15.Height)
         mal15.Text = montp15 & "/" & monftp15 & " Ang: " & monang15
         mal15.Visible = monwe15
         monknopf15.Visible = monkn15
@@ -209,9 +209,9 @@ Partial Public Class Map1
         monknopf16.BackgroundImage = monster16
         gal16.Text = "Gold +" & gold16
         gal16.Location = New Point(gold16llx, gold16lly)
-        gal16.Size = New Size(gold16lsx, gal16.Width)
+        gal16.Size = New Size(gold16lsx, gal16.Height)
         mal16.Location = New Point(labtp16lx, labtp16ly)
-        mal16.Size = New Size(labtp16sx, mal16.Width)
+        mal16.Size = New Size(labtp16sx, mal16.Height)
         mal16.Text = montp16 & "/" & monftp16 & " Ang: " & monang16
         mal16.Visible = monwe16
         monknopf16.Visible = monkn16
@@ -221,9 +221,9 @@ Partial Public Class Map1
         monknopf17.BackgroundImage = monster17
         gal17.Text = "Gold +" & gold17
         gal17.Location = New Point(gold17llx, gold17lly)
-        gal17.Size = New Size(gold17lsx, gal17.Width)
+        gal17.Size = New Size(gold17lsx, gal17.Height)
         mal17.Location = New Point(labtp17lx, labtp17ly)
-        mal17.Size = New Size(labtp17sx, mal17.Width)
+        mal17.Size = New Size(labtp17sx, mal17.Height)
         mal17.Text = montp17 & "/" & monftp17 & " Ang: " & monang17
         mal17.Visible = monwe17
         monknopf17.Visible = monkn17
@@ -233,9 +233,9 @@ Partial Public Class Map1
         monknopf18.BackgroundImage = monster18
         gal18.Text = "Gold +" & gold18
         gal18.Location = New Point(gold18llx, gold18lly)
-        gal18.Size = New Size(gold18lsx, gal18.Width)
+        gal18.Size = New Size(gold18lsx, gal18.Height)
         mal18.Location = New Point(labtp18lx, labtp18ly)
-        mal18.Size = New Size(labtp18sx, mal18.Width)
+        mal18.Size = New Size(labtp18sx, mal18.Height)
         mal18.Text = montp18 & "/" & monftp18 & " Ang: " & monang18
         mal18.Visible = monwe18
         monknopf18.Visible = monkn18
